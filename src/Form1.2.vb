@@ -397,7 +397,7 @@ Partial Public Class Form1
 
                 xmlmediacontent.SetAttribute("filesize", tbmediacontentfilesize.Text)
 
-                xmlmediacontent.SetAttribute("type", cbmediacontenttype.SelectedItem)
+                xmlmediacontent.SetAttribute("type", cbmediacontenttype.Text)
                 xmlmediacontent.SetAttribute("medium", tbmediacontentmedium.SelectedItem)
 
                 xmlmediacontent.SetAttribute("isDefault", CStr(cbmediacontentisdefault.Checked))

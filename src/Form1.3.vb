@@ -36,6 +36,20 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Lee el RSS de la dirección escrita en la url de source y rellena el título con el del canal
+    ''' </summary>
+    Private Sub btsourceobtenerdeurl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btsourceobtenerdeurl.Click
+        Dim objXMLDoc As New XmlDocument
+
+        Try
+            objXMLDoc.Load(tbsourceurl.Text)
+            tbsourcetitle.Text = objXMLDoc.SelectSingleNode("//channel/title").InnerText
+        Catch Excepcion As Exception
+            MessageBox.Show("No se puede leer el fichero. El mensaje es: " & Excepcion.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Video on demand uses only the publish date, so the live start and end pickers are disabled.
     ''' </summary>
     Private Sub RbVoD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RbVoD.CheckedChanged
@@ -232,11 +246,9 @@ Partial Public Class Form1
         End If
 
         resultadoitem.Show()
-        ' The single-line output drops the first 168 characters of InnerXml and shows the rest, so
-        ' it relies on GeneraXML always producing a leading section of exactly that length. Any
-        ' change to what GeneraXML writes before the item shifts this cut, and a document shorter
-        ' than 168 characters makes Substring throw ArgumentOutOfRangeException.
-        resultadoitem.mostrarxml(xmlsalida.InnerXml.Substring(168, xmlsalida.InnerXml.Length - 168))
+        ' The single-line output drops what InnerXml holds before the item start tag (the rss
+        ' start tag with its namespace declarations) and shows the rest, so it starts with <item>.
+        resultadoitem.mostrarxml(xmlsalida.InnerXml.Substring(xmlsalida.InnerXml.IndexOf("<item>")))
 
     End Sub
 
@@ -483,21 +495,6 @@ Partial Public Class Form1
         End If
 
 
-        If Tbgimagelink09.Text <> "" Then
-            Try
-                objWebClient = New System.Net.WebClient
-                LECT_IMAGEN = New MemoryStream(objWebClient.DownloadData(Tbgimagelink09.Text))
-                PBgimagelink09.Image = System.Drawing.Bitmap.FromStream(LECT_IMAGEN)
-                objWebClient = Nothing
-                LECT_IMAGEN = Nothing
-            Catch WebExcp As WebException
-                Try
-                    Mensaje = Mensaje & "La URL " & Tbgimagelink09.Text & " devolvió un error " & CType(WebExcp.Response, System.Net.HttpWebResponse).StatusCode & " --> " & CType(WebExcp.Response, System.Net.HttpWebResponse).StatusDescription & vbNewLine
-                Catch
-                    Mensaje = Mensaje & "La URL " & Tbgimagelink09.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
-                End Try
-            End Try
-        End If
         If Tbgimagelink09.Text <> "" Then
             Try
                 objWebClient = New System.Net.WebClient

@@ -10,10 +10,11 @@ Partial Public Class Form1
     Private Sub MuestraMedio(ByVal medio As Integer)
         tbmediacontenturl.Text = mediagroupmedios(medio).url
         tbmediacontentfilesize.Text = mediagroupmedios(medio).filesize
-        ' SelectedItem only selects a value already among the combo's items. A stored value not in
+        ' The type combo has no list, so its text is set as stored. For medium and expression,
+        ' SelectedItem only selects a value already among the combo's items; a stored value not in
         ' the list leaves the previous selection showing, and a later save would write that value
         ' back.
-        cbmediacontenttype.SelectedItem = mediagroupmedios(medio).type
+        cbmediacontenttype.Text = mediagroupmedios(medio).type
         tbmediacontentmedium.SelectedItem = mediagroupmedios(medio).medium
         tbmediacontentexpression.SelectedItem = mediagroupmedios(medio).expression
         tbmediacontentbitrate.Text = mediagroupmedios(medio).bitrate
@@ -33,9 +34,10 @@ Partial Public Class Form1
     Private Sub GuardaMedio(ByVal medio As Integer)
         mediagroupmedios(medio).url = tbmediacontenturl.Text
         mediagroupmedios(medio).filesize = tbmediacontentfilesize.Text
-        ' Reads SelectedItem, not Text, so text typed into a combo but not picked from its list is
-        ' not kept. With nothing selected, CStr returns Nothing rather than an empty string.
-        mediagroupmedios(medio).type = CStr(cbmediacontenttype.SelectedItem)
+        ' The type is read from Text, so a type typed in is kept. Medium and expression read
+        ' SelectedItem, so text typed into them but not picked from their list is not kept. With
+        ' nothing selected, CStr returns Nothing rather than an empty string.
+        mediagroupmedios(medio).type = cbmediacontenttype.Text
         mediagroupmedios(medio).medium = CStr(tbmediacontentmedium.SelectedItem)
         mediagroupmedios(medio).expression = CStr(tbmediacontentexpression.SelectedItem)
         mediagroupmedios(medio).bitrate = tbmediacontentbitrate.Text
