@@ -74,9 +74,9 @@ Partial Public Class Form1
             Dim xmlDescription As XmlElement
             xmlDescription = xmldoc.CreateElement("description")
             ' InnerText is escaped when the document is saved, so the inserted "<br>" is stored as
-            ' text (&lt;br&gt;), not as a child element. Only CR+LF pairs are replaced; a lone LF
-            ' is left as it is.
-            xmlDescription.InnerText = tbdescription.Text.Replace(ControlChars.NewLine, "<br>")
+            ' text (&lt;br&gt;), not as a child element. The line break of the system the program
+            ' runs on is replaced (CR+LF on Windows, LF under Mono).
+            xmlDescription.InnerText = tbdescription.Text.Replace(Environment.NewLine, "<br>")
             xmlitem.AppendChild(xmlDescription)
         End If
 
@@ -293,7 +293,7 @@ Partial Public Class Form1
 
         If tbmediadescription.Text <> "" Then
             xmlmediadescription = xmldoc.CreateElement("media:description", "http://search.yahoo.com/mrss/")
-            xmlmediadescription.InnerText = tbmediadescription.Text.Replace(ControlChars.NewLine, "<br>")
+            xmlmediadescription.InnerText = tbmediadescription.Text.Replace(Environment.NewLine, "<br>")
             xmlitem.AppendChild(xmlmediadescription)
         End If
 
@@ -562,9 +562,9 @@ Partial Public Class Form1
         If tbitunessummary.Text <> "" Then
 
             xmlitunessummary = xmldoc.CreateElement("itunes:summary", "http://www.itunes.com/dtds/podcast-1.0.dtd")
-            ' As with description, only CR+LF pairs become "<br>", and that text is escaped when
-            ' saved.
-            xmlitunessummary.InnerText = tbitunessummary.Text.Replace(ControlChars.NewLine, "<br>")
+            ' As with description, the system's line breaks become "<br>", and that text is escaped
+            ' when saved.
+            xmlitunessummary.InnerText = tbitunessummary.Text.Replace(Environment.NewLine, "<br>")
 
             xmlitem.AppendChild(xmlitunessummary)
         End If

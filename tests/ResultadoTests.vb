@@ -7,7 +7,7 @@ Public Class ResultadoTests
         Using f = Abre()
             f.tbtitle.Text = "Título"
             f.tblink.Text = "http://127.0.0.1/video"
-            f.tbdescription.Text = "Primera línea" & ControlChars.NewLine & "segunda"
+            f.tbdescription.Text = "Primera línea" & Environment.NewLine & "segunda"
             f.tbauthor.Text = "ana@us.es"
             f.tbauthor2.Text = "Ana"
             f.tbcomments.Text = "http://127.0.0.1/comentarios"
@@ -35,7 +35,7 @@ Public Class ResultadoTests
             f.Tbgimagelink00.Text = "http://127.0.0.1/a.png"
             f.Tbgimagelink01.Text = "http://127.0.0.1/b.png"
             f.tbmediatitle.Text = "Título"
-            f.tbmediadescription.Text = "Descripción"
+            f.tbmediadescription.Text = "Descripción" & Environment.NewLine & "dos"
             f.cbmediadirectriz.SelectedIndex = 0
             f.cbmediaunesco.SelectedIndex = 1
             f.tbmediakeywords.Text = "uno, dos"
@@ -65,7 +65,7 @@ Public Class ResultadoTests
             f.tbmediacontentlang.Text = "es"
             f.tbitunesauthor.Text = "Ana"
             f.tbitunessubtitle.Text = "Subtítulo"
-            f.tbitunessummary.Text = "Resumen"
+            f.tbitunessummary.Text = "Resumen" & Environment.NewLine & "dos"
             f.tbitunesduration.Text = "01:02:05"
             f.tbituneskeywords.Text = "uno, dos"
             f.tbgeorsspoint.Text = "37.38 -5.99"
@@ -86,8 +86,11 @@ Public Class ResultadoTests
             Assert.Equal("Tue, 15 Dec 2026 09:05:03 +0100", item("pubDate").InnerText)
             Assert.Equal("2026-12-15", item("g:publish_date").InnerText)
             Assert.Equal("Calle Mayor 1, Sevilla, Sevilla, 41001, España", item("g:location").InnerText)
+            Assert.Equal("Descripción<br>dos", item("media:description").InnerText)
+            Assert.Equal("Resumen<br>dos", item("itunes:summary").InnerText)
             Assert.Equal("video/mp4", item("media:content").Attributes("type").Value)
             Assert.Equal("", Resultado.tbwarnings.Text)
+
         End Using
     End Sub
 
@@ -114,11 +117,13 @@ Public Class ResultadoTests
     Public Sub GenerarEnUnaLineaEmpiezaPorElItem()
         Using f = Abre()
             RellenaMinimo(f)
+            f.tbdescription.Text = "Linea uno" & Environment.NewLine & "Linea dos"
 
             Pulsa(f.btgenerarlinea)
 
             Dim texto = Resultado.tbresultado.Text
             Assert.StartsWith("<item><title>Título</title><link>http://127.0.0.1/video</link>", texto)
+            Assert.Contains("<description>Linea uno&lt;br&gt;Linea dos</description>", texto)
             Assert.DoesNotContain(vbLf, texto)
         End Using
     End Sub
