@@ -91,6 +91,12 @@ Public Class ResultadoTests
             Assert.Equal("video/mp4", item("media:content").Attributes("type").Value)
             Assert.Equal("", Resultado.tbwarnings.Text)
 
+            'Se vuelve a generar con todo el resultado seleccionado, como para copiarlo
+            Resultado.tbresultado.Focus()
+            Resultado.tbresultado.SelectAll()
+            Pulsa(f.btgenerarlinea)
+
+            Assert.StartsWith("<item><title>Título</title>", Resultado.tbresultado.Text)
         End Using
     End Sub
 
