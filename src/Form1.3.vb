@@ -318,8 +318,8 @@ Partial Public Class Form1
                 Dim LECT_IMAGEN As MemoryStream
                 Dim objWebClient As New System.Net.WebClient
 
-                ' Only WebException is handled here. An exception from decoding the downloaded
-                ' bytes as an image is not caught by this block.
+                ' A WebException reports the HTTP error. Bytes that do not decode as an image
+                ' are reported by the last Catch.
                 LECT_IMAGEN = New MemoryStream(objWebClient.DownloadData(tbmediathumbnailurl.Text))
                 PBmediathumbnail.Image = System.Drawing.Bitmap.FromStream(LECT_IMAGEN)
 
@@ -337,6 +337,8 @@ Partial Public Class Form1
                 Catch
                     MsgBox("La consulta web contiene errores y no se obtuvo respuesta" & vbNewLine)
                 End Try
+            Catch Excepcion As Exception
+                MsgBox("La URL " & tbmediathumbnailurl.Text & " no devolvió una imagen válida", MsgBoxStyle.Critical, "Error de consulta http")
             End Try
         End If
     End Sub
@@ -363,6 +365,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink00.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink00.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -379,6 +383,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink01.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink01.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -395,6 +401,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink02.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink02.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -411,6 +419,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink03.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink03.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -427,6 +437,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink04.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink04.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -443,6 +455,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink05.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink05.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -459,6 +473,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink06.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink06.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -475,6 +491,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink07.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink07.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -491,6 +509,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink08.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink08.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 
@@ -508,6 +528,8 @@ Partial Public Class Form1
                 Catch
                     Mensaje = Mensaje & "La URL " & Tbgimagelink09.Text & " contiene errores y no se obtuvo respuesta" & vbNewLine
                 End Try
+            Catch Excepcion As Exception
+                Mensaje = Mensaje & "La URL " & Tbgimagelink09.Text & " no devolvió una imagen válida" & vbNewLine
             End Try
         End If
 

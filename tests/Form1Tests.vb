@@ -58,8 +58,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ProbarImagenesAvisaUnaVezDeCadaFallo()
-        Using servidor As New Servidor(New Dictionary(Of String, Byte()) From {{"a.png", Png(4, 3)}}), f = Abre()
+        Using servidor As New Servidor(New Dictionary(Of String, Byte()) From {{"a.png", Png(4, 3)}, {"pagina.html", Text.Encoding.UTF8.GetBytes("<html></html>")}}), f = Abre()
             f.Tbgimagelink00.Text = servidor.Raiz & "a.png"
+            f.Tbgimagelink05.Text = servidor.Raiz & "pagina.html"
             f.Tbgimagelink09.Text = servidor.Raiz & "no.png"
 
             Dim mensaje = Assert.Single(PulsaConDialogos(f.tbgimagelinkprobar))
@@ -68,6 +69,7 @@ Public Class Form1Tests
             Assert.Null(f.PBgimagelink09.Image)
             Assert.Single(Text.RegularExpressions.Regex.Matches(mensaje, Text.RegularExpressions.Regex.Escape(f.Tbgimagelink09.Text)))
             Assert.Contains("404", mensaje)
+            Assert.Contains(f.Tbgimagelink05.Text & " no devolvió una imagen válida", mensaje)
         End Using
     End Sub
 

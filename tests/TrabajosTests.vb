@@ -25,7 +25,7 @@ Public Class TrabajosTests
 
     <Fact>
     Public Sub CalcularMiniaturaTomaElTamanoDeLaImagen()
-        Using servidor As New Servidor(New Dictionary(Of String, Byte()) From {{"mini.png", Png(40, 30)}}), f = Abre()
+        Using servidor As New Servidor(New Dictionary(Of String, Byte()) From {{"mini.png", Png(40, 30)}, {"pagina.html", Text.Encoding.UTF8.GetBytes("<html></html>")}}), f = Abre()
             f.tbmediathumbnailurl.Text = "url"
             Pulsa(f.btCalcularmediathumbnail)
             Assert.Null(f.PBmediathumbnail.Image)
@@ -38,6 +38,10 @@ Public Class TrabajosTests
 
             f.tbmediathumbnailurl.Text = servidor.Raiz & "no.png"
             Assert.Contains("404", Assert.Single(PulsaConDialogos(f.btCalcularmediathumbnail)))
+
+            f.tbmediathumbnailurl.Text = servidor.Raiz & "pagina.html"
+            Assert.Contains("no devolvió una imagen válida", Assert.Single(PulsaConDialogos(f.btCalcularmediathumbnail)))
+            Assert.Equal("30", f.tbmediathumbnailheight.Text)
         End Using
     End Sub
 
