@@ -106,7 +106,7 @@ Partial Public Class Form1
             xmlguid = xmldoc.CreateElement("guid")
             ' Boolean.ToString gives "True"/"False"; lowercasing gives the XML boolean form
             ' "true"/"false".
-            xmlguid.SetAttribute("isPermalink", cbIsPermalink.Checked.ToString.ToLower)
+            xmlguid.SetAttribute("isPermaLink", cbIsPermalink.Checked.ToString.ToLower)
             xmlguid.InnerText = tbguid.Text
             xmlitem.AppendChild(xmlguid)
         End If
@@ -362,7 +362,7 @@ Partial Public Class Form1
             xmlmediacredit1.SetAttribute("role", tbmediacredit1rol.Text)
             xmlmediacredit1.InnerText = tbmediacredit1.Text
             xmlitem.AppendChild(xmlmediacredit1)
-        ElseIf Not (tbmediacredit1rol.Text = "rol") Or Not (tbmediacredit1rol.Text = "") And Not (tbmediacredit1.Text = "") Then
+        ElseIf (Not (tbmediacredit1rol.Text = "rol") And Not (tbmediacredit1rol.Text = "")) Or Not (tbmediacredit1.Text = "") Then
             utils.addWarning("<media:credit>: Los datos son incorrectos. No se incluirá este elemento en el código.")
         End If
 
@@ -371,7 +371,7 @@ Partial Public Class Form1
             xmlmediacredit2.SetAttribute("role", tbmediacredit2rol.Text)
             xmlmediacredit2.InnerText = tbmediacredit2.Text
             xmlitem.AppendChild(xmlmediacredit2)
-        ElseIf Not (tbmediacredit2rol.Text = "rol") Or Not (tbmediacredit2rol.Text = "") And Not (tbmediacredit2.Text = "") Then
+        ElseIf (Not (tbmediacredit2rol.Text = "rol") And Not (tbmediacredit2rol.Text = "")) Or Not (tbmediacredit2.Text = "") Then
             utils.addWarning("<media:credit>: Los datos son incorrectos. No se incluirá este elemento en el código.")
         End If
 
@@ -380,7 +380,7 @@ Partial Public Class Form1
             xmlmediacredit3.SetAttribute("role", tbmediacredit3rol.Text)
             xmlmediacredit3.InnerText = tbmediacredit3.Text
             xmlitem.AppendChild(xmlmediacredit3)
-        ElseIf Not (tbmediacredit3rol.Text = "rol") Or Not (tbmediacredit3rol.Text = "") And Not (tbmediacredit3.Text = "") Then
+        ElseIf (Not (tbmediacredit3rol.Text = "rol") And Not (tbmediacredit3rol.Text = "")) Or Not (tbmediacredit3.Text = "") Then
             utils.addWarning("<media:credit>: Los datos son incorrectos. No se incluirá este elemento en el código")
 
         End If
@@ -395,12 +395,12 @@ Partial Public Class Form1
                 xmlmediacontent = xmldoc.CreateElement("media:content", "http://search.yahoo.com/mrss/")
                 xmlmediacontent.SetAttribute("url", tbmediacontenturl.Text)
 
-                xmlmediacontent.SetAttribute("filesize", tbmediacontentfilesize.Text)
+                xmlmediacontent.SetAttribute("fileSize", tbmediacontentfilesize.Text)
 
                 xmlmediacontent.SetAttribute("type", cbmediacontenttype.Text)
                 xmlmediacontent.SetAttribute("medium", tbmediacontentmedium.SelectedItem)
 
-                xmlmediacontent.SetAttribute("isDefault", CStr(cbmediacontentisdefault.Checked))
+                xmlmediacontent.SetAttribute("isDefault", cbmediacontentisdefault.Checked.ToString.ToLower)
                 xmlmediacontent.SetAttribute("expression", CStr(tbmediacontentexpression.SelectedItem))
 
 

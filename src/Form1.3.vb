@@ -21,7 +21,9 @@ Partial Public Class Form1
 
         If ofdSource.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                objXMLDoc.Load(ofdSource.OpenFile())
+                Using fuente As Stream = ofdSource.OpenFile()
+                    objXMLDoc.Load(fuente)
+                End Using
                 ' SelectSingleNode returns Nothing when the element is missing, and reading
                 ' InnerText then throws. That exception is reported by the Catch below. The title
                 ' may already be filled in when only the link is missing.

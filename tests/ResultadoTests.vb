@@ -82,7 +82,7 @@ Public Class ResultadoTests
                           "media:content", "itunes:author", "itunes:subtitle", "itunes:summary", "itunes:duration", "itunes:keywords", "georss:point"},
                          item.ChildNodes.Cast(Of XmlNode).Select(Function(n) n.Name).ToArray)
             Assert.Equal("ana@us.es (Ana)", item("author").InnerText)
-            Assert.Equal("true", item("guid").Attributes("isPermalink").Value)
+            Assert.Equal("true", item("guid").Attributes("isPermaLink").Value)
             Assert.Equal("Tue, 15 Dec 2026 09:05:03 +0100", item("pubDate").InnerText)
             Assert.Equal("2026-12-15", item("g:publish_date").InnerText)
             Assert.Equal("Calle Mayor 1, Sevilla, Sevilla, 41001, España", item("g:location").InnerText)
