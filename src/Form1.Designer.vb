@@ -149,9 +149,9 @@ Partial Class Form1
     Friend WithEvents tbmediacredit2rol As System.Windows.Forms.TextBox
     Friend WithEvents tbmediacredit2 As System.Windows.Forms.TextBox
     Friend WithEvents tbmediacredit1rol As System.Windows.Forms.TextBox
-    Friend WithEvents tbmediacontentexpression As System.Windows.Forms.ComboBox
+    Friend WithEvents cbmediacontentexpression As System.Windows.Forms.ComboBox
     Friend WithEvents cbmediacontentisdefault As System.Windows.Forms.CheckBox
-    Friend WithEvents tbmediacontentmedium As System.Windows.Forms.ComboBox
+    Friend WithEvents cbmediacontentmedium As System.Windows.Forms.ComboBox
     Friend WithEvents btCopiarmediacontenturl As System.Windows.Forms.Button
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
@@ -174,7 +174,7 @@ Partial Class Form1
     Friend WithEvents btmediacontentProbar As System.Windows.Forms.Button
     Friend WithEvents PBmediathumbnail As System.Windows.Forms.PictureBox
     Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents tbgimagelinkprobar As System.Windows.Forms.Button
+    Friend WithEvents btgimagelinkprobar As System.Windows.Forms.Button
     Friend WithEvents PBgimagelink09 As System.Windows.Forms.PictureBox
     Friend WithEvents PBgimagelink08 As System.Windows.Forms.PictureBox
     Friend WithEvents PBgimagelink07 As System.Windows.Forms.PictureBox

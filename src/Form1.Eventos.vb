@@ -349,7 +349,7 @@ Partial Public Class Form1
     ''' Each image link is downloaded independently, so one failure does not stop the others. Error
     ''' texts are gathered in Mensaje and shown together at the end.
     ''' </summary>
-    Private Sub tbgimagelinkprobar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbgimagelinkprobar.Click
+    Private Sub btgimagelinkprobar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btgimagelinkprobar.Click
         Dim objWebClient As WebClient
         Dim LECT_IMAGEN As MemoryStream
         Dim Mensaje As String = ""

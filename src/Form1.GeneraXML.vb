@@ -17,7 +17,7 @@ Partial Public Class Form1
         Dim xmlitem As XmlElement
         Dim xmlTitle, xmlLink As XmlElement
         Dim xmlAuthor, xmlComments, xmlCategory, xmlUnesco, xmlPubDate As XmlElement
-        Dim xmlEnclossure As XmlElement
+        Dim xmlEnclosure As XmlElement
         Dim xmlguid As XmlElement
         Dim xmlgpublishdate As XmlElement
         Dim xmleventdaterange, xmlgstart, xmlgend As XmlElement
@@ -137,12 +137,12 @@ Partial Public Class Form1
             ' values left empty or at its placeholder drops the enclosure with a warning.
             If tbenclosurelength.Text <> "" And cbenclosuretype.SelectedItem <> "" And tbenclosurelength.Text <> "length" And cbenclosuretype.SelectedItem <> "MIME" Then
 
-                xmlEnclossure = xmldoc.CreateElement("enclosure")
-                xmlEnclossure.SetAttribute("url", tbenclosure.Text)
-                xmlEnclossure.SetAttribute("type", cbenclosuretype.SelectedItem)
-                xmlEnclossure.SetAttribute("length", tbenclosurelength.Text)
+                xmlEnclosure = xmldoc.CreateElement("enclosure")
+                xmlEnclosure.SetAttribute("url", tbenclosure.Text)
+                xmlEnclosure.SetAttribute("type", cbenclosuretype.SelectedItem)
+                xmlEnclosure.SetAttribute("length", tbenclosurelength.Text)
 
-                xmlitem.AppendChild(xmlEnclossure)
+                xmlitem.AppendChild(xmlEnclosure)
             Else
                 utils.addWarning("<enclosure>: El elemento necesita que los atributos url, length y type tengan valor. No se ha incluido este elemento en la etiqueta")
             End If
@@ -398,10 +398,10 @@ Partial Public Class Form1
                 xmlmediacontent.SetAttribute("fileSize", tbmediacontentfilesize.Text)
 
                 xmlmediacontent.SetAttribute("type", cbmediacontenttype.Text)
-                xmlmediacontent.SetAttribute("medium", tbmediacontentmedium.SelectedItem)
+                xmlmediacontent.SetAttribute("medium", cbmediacontentmedium.SelectedItem)
 
                 xmlmediacontent.SetAttribute("isDefault", cbmediacontentisdefault.Checked.ToString.ToLower)
-                xmlmediacontent.SetAttribute("expression", CStr(tbmediacontentexpression.SelectedItem))
+                xmlmediacontent.SetAttribute("expression", CStr(cbmediacontentexpression.SelectedItem))
 
 
                 xmlmediacontent.SetAttribute("bitrate", tbmediacontentbitrate.Text)

@@ -44,7 +44,7 @@ Partial Class Form1
         Me.tbtitle = New System.Windows.Forms.TextBox
         Me.TabPage2 = New System.Windows.Forms.TabPage
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
-        Me.tbgimagelinkprobar = New System.Windows.Forms.Button
+        Me.btgimagelinkprobar = New System.Windows.Forms.Button
         Me.TableLayoutPanel6 = New System.Windows.Forms.TableLayoutPanel
         Me.PBgimagelink00 = New System.Windows.Forms.PictureBox
         Me.PBgimagelink09 = New System.Windows.Forms.PictureBox
@@ -127,9 +127,9 @@ Partial Class Form1
         Me.btmediagroup5 = New System.Windows.Forms.Button
         Me.btmediagroup6 = New System.Windows.Forms.Button
         Me.cbmediagroupUsar = New System.Windows.Forms.CheckBox
-        Me.tbmediacontentexpression = New System.Windows.Forms.ComboBox
+        Me.cbmediacontentexpression = New System.Windows.Forms.ComboBox
         Me.cbmediacontentisdefault = New System.Windows.Forms.CheckBox
-        Me.tbmediacontentmedium = New System.Windows.Forms.ComboBox
+        Me.cbmediacontentmedium = New System.Windows.Forms.ComboBox
         Me.btCopiarmediacontenturl = New System.Windows.Forms.Button
         Me.tbmediacontentlang = New System.Windows.Forms.TextBox
         Me.Label39 = New System.Windows.Forms.Label
@@ -583,7 +583,7 @@ Partial Class Form1
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.tbgimagelinkprobar)
+        Me.GroupBox4.Controls.Add(Me.btgimagelinkprobar)
         Me.GroupBox4.Controls.Add(Me.TableLayoutPanel6)
         Me.GroupBox4.Controls.Add(Me.TableLayoutPanel3)
         Me.GroupBox4.Location = New System.Drawing.Point(6, 201)
@@ -593,14 +593,14 @@ Partial Class Form1
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "g:imagelink"
         '
-        'tbgimagelinkprobar
+        'btgimagelinkprobar
         '
-        Me.tbgimagelinkprobar.Location = New System.Drawing.Point(346, 183)
-        Me.tbgimagelinkprobar.Name = "tbgimagelinkprobar"
-        Me.tbgimagelinkprobar.Size = New System.Drawing.Size(75, 23)
-        Me.tbgimagelinkprobar.TabIndex = 2
-        Me.tbgimagelinkprobar.Text = "Probar"
-        Me.tbgimagelinkprobar.UseVisualStyleBackColor = True
+        Me.btgimagelinkprobar.Location = New System.Drawing.Point(346, 183)
+        Me.btgimagelinkprobar.Name = "btgimagelinkprobar"
+        Me.btgimagelinkprobar.Size = New System.Drawing.Size(75, 23)
+        Me.btgimagelinkprobar.TabIndex = 2
+        Me.btgimagelinkprobar.Text = "Probar"
+        Me.btgimagelinkprobar.UseVisualStyleBackColor = True
         '
         'TableLayoutPanel6
         '
@@ -1328,9 +1328,9 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.btmediacontentProbar)
         Me.GroupBox1.Controls.Add(Me.btObtenerdatosdearchivo)
         Me.GroupBox1.Controls.Add(Me.GroupBox5)
-        Me.GroupBox1.Controls.Add(Me.tbmediacontentexpression)
+        Me.GroupBox1.Controls.Add(Me.cbmediacontentexpression)
         Me.GroupBox1.Controls.Add(Me.cbmediacontentisdefault)
-        Me.GroupBox1.Controls.Add(Me.tbmediacontentmedium)
+        Me.GroupBox1.Controls.Add(Me.cbmediacontentmedium)
         Me.GroupBox1.Controls.Add(Me.btCopiarmediacontenturl)
         Me.GroupBox1.Controls.Add(Me.tbmediacontentlang)
         Me.GroupBox1.Controls.Add(Me.Label39)
@@ -1498,15 +1498,15 @@ Partial Class Form1
         Me.cbmediagroupUsar.Text = "Usar grupos"
         Me.cbmediagroupUsar.UseVisualStyleBackColor = True
         '
-        'tbmediacontentexpression
+        'cbmediacontentexpression
         '
-        Me.tbmediacontentexpression.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.tbmediacontentexpression.FormattingEnabled = True
-        Me.tbmediacontentexpression.Items.AddRange(New Object() {"sample", "full", "nonstop"})
-        Me.tbmediacontentexpression.Location = New System.Drawing.Point(138, 117)
-        Me.tbmediacontentexpression.Name = "tbmediacontentexpression"
-        Me.tbmediacontentexpression.Size = New System.Drawing.Size(106, 21)
-        Me.tbmediacontentexpression.TabIndex = 37
+        Me.cbmediacontentexpression.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbmediacontentexpression.FormattingEnabled = True
+        Me.cbmediacontentexpression.Items.AddRange(New Object() {"sample", "full", "nonstop"})
+        Me.cbmediacontentexpression.Location = New System.Drawing.Point(138, 117)
+        Me.cbmediacontentexpression.Name = "cbmediacontentexpression"
+        Me.cbmediacontentexpression.Size = New System.Drawing.Size(106, 21)
+        Me.cbmediacontentexpression.TabIndex = 37
         '
         'cbmediacontentisdefault
         '
@@ -1518,15 +1518,15 @@ Partial Class Form1
         Me.cbmediacontentisdefault.Text = "isDefault"
         Me.cbmediacontentisdefault.UseVisualStyleBackColor = True
         '
-        'tbmediacontentmedium
+        'cbmediacontentmedium
         '
-        Me.tbmediacontentmedium.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.tbmediacontentmedium.FormattingEnabled = True
-        Me.tbmediacontentmedium.Items.AddRange(New Object() {"image", "audio", "video", "document", "executable"})
-        Me.tbmediacontentmedium.Location = New System.Drawing.Point(138, 91)
-        Me.tbmediacontentmedium.Name = "tbmediacontentmedium"
-        Me.tbmediacontentmedium.Size = New System.Drawing.Size(106, 21)
-        Me.tbmediacontentmedium.TabIndex = 35
+        Me.cbmediacontentmedium.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbmediacontentmedium.FormattingEnabled = True
+        Me.cbmediacontentmedium.Items.AddRange(New Object() {"image", "audio", "video", "document", "executable"})
+        Me.cbmediacontentmedium.Location = New System.Drawing.Point(138, 91)
+        Me.cbmediacontentmedium.Name = "cbmediacontentmedium"
+        Me.cbmediacontentmedium.Size = New System.Drawing.Size(106, 21)
+        Me.cbmediacontentmedium.TabIndex = 35
         '
         'btCopiarmediacontenturl
         '

@@ -15,8 +15,8 @@ Partial Public Class Form1
         ' the list leaves the previous selection showing, and a later save would write that value
         ' back.
         cbmediacontenttype.Text = mediagroupmedios(medio).type
-        tbmediacontentmedium.SelectedItem = mediagroupmedios(medio).medium
-        tbmediacontentexpression.SelectedItem = mediagroupmedios(medio).expression
+        cbmediacontentmedium.SelectedItem = mediagroupmedios(medio).medium
+        cbmediacontentexpression.SelectedItem = mediagroupmedios(medio).expression
         tbmediacontentbitrate.Text = mediagroupmedios(medio).bitrate
         tbmediacontentframerate.Text = mediagroupmedios(medio).framerate
         tbmediacontentsamplingrate.Text = mediagroupmedios(medio).samplingrate
@@ -38,8 +38,8 @@ Partial Public Class Form1
         ' SelectedItem, so text typed into them but not picked from their list is not kept. With
         ' nothing selected, CStr returns Nothing rather than an empty string.
         mediagroupmedios(medio).type = cbmediacontenttype.Text
-        mediagroupmedios(medio).medium = CStr(tbmediacontentmedium.SelectedItem)
-        mediagroupmedios(medio).expression = CStr(tbmediacontentexpression.SelectedItem)
+        mediagroupmedios(medio).medium = CStr(cbmediacontentmedium.SelectedItem)
+        mediagroupmedios(medio).expression = CStr(cbmediacontentexpression.SelectedItem)
         mediagroupmedios(medio).bitrate = tbmediacontentbitrate.Text
         mediagroupmedios(medio).framerate = tbmediacontentframerate.Text
         mediagroupmedios(medio).samplingrate = tbmediacontentsamplingrate.Text

@@ -28,7 +28,7 @@ Public Class Form1Tests
 
             f.cbmediagroupUsar.Checked = True
             Pulsa(f.btmediagroup1)
-            f.tbmediacontentmedium.SelectedItem = "video"
+            f.cbmediacontentmedium.SelectedItem = "video"
             Pulsa(f.btmediagroup2)
             Assert.Equal("", f.cbmediacontenttype.Text)
             f.tbmediacontenturl.Text = "http://127.0.0.1/b.mp3"
@@ -63,7 +63,7 @@ Public Class Form1Tests
             f.Tbgimagelink05.Text = servidor.Raiz & "pagina.html"
             f.Tbgimagelink09.Text = servidor.Raiz & "no.png"
 
-            Dim mensaje = Assert.Single(PulsaConDialogos(f.tbgimagelinkprobar))
+            Dim mensaje = Assert.Single(PulsaConDialogos(f.btgimagelinkprobar))
 
             Assert.Equal(4, f.PBgimagelink00.Image.Width)
             Assert.Null(f.PBgimagelink09.Image)
